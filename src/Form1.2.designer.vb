@@ -1,0 +1,61 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btnMasterReset As Button
+    Friend WithEvents lblSlow1 As Label
+    Friend WithEvents lblSlowFire2 As Label
+    Friend WithEvents SerialPort1 As IO.Ports.SerialPort
+    Friend WithEvents gbNMC As GroupBox
+    Friend WithEvents pbNMCRA As PictureBox
+    Friend WithEvents pbNMCR2 As PictureBox
+    Friend WithEvents pbNMCR1 As PictureBox
+    Friend WithEvents pbNMCTA As PictureBox
+    Friend WithEvents pbNMCT2 As PictureBox
+    Friend WithEvents pbNMCT1 As PictureBox
+    Friend WithEvents cbNMCRapidAlibi As CheckBox
+    Friend WithEvents cbNMCTimedAlibi As CheckBox
+    Friend WithEvents lblNMCAlibi As Label
+    Friend WithEvents lblNMCString2 As Label
+    Friend WithEvents lblNMCString1 As Label
+    Friend WithEvents lblNMCRapidFire As Label
+    Friend WithEvents lblNMCTimedFire As Label
+    Friend WithEvents lblNMCSlowFire As Label
+    Friend WithEvents btnPause As Button
+    Friend WithEvents btnGo As Button
+    Friend WithEvents btnGoTo As Button
+    Friend WithEvents pbSF1 As PictureBox
+    Friend WithEvents pbSF2 As PictureBox
+    Friend WithEvents gbTimedFire As GroupBox
+    Friend WithEvents pbTFT2A As PictureBox
+    Friend WithEvents pbTFS4 As PictureBox
+    Friend WithEvents pbTFS3 As PictureBox
+    Friend WithEvents pbTFT1A As PictureBox
+    Friend WithEvents pbTFS2 As PictureBox
+    Friend WithEvents pbTFS1 As PictureBox
+    Friend WithEvents cbTimed2Alibi As CheckBox
+    Friend WithEvents cbTimed1Alibi As CheckBox
+    Friend WithEvents lblTFT1 As Label
+    Friend WithEvents lblTFT2 As Label
+    Friend WithEvents pbNMCSF As PictureBox
+    Friend WithEvents gbRapidFire As GroupBox
+    Friend WithEvents lblRFT2 As Label
+    Friend WithEvents pbRFT2A As PictureBox
+    Friend WithEvents pbRFS4 As PictureBox
+    Friend WithEvents pbRFS3 As PictureBox
+    Friend WithEvents pbRFT1A As PictureBox
+    Friend WithEvents pbRFS2 As PictureBox
+    Friend WithEvents pbRFS1 As PictureBox
+    Friend WithEvents cbRapid2Alibi As CheckBox
+    Friend WithEvents cbRapid1Alibi As CheckBox
+    Friend WithEvents lblRFT1 As Label
+    Friend WithEvents MenuStrip1 As MenuStrip
+    Friend WithEvents mnuMode As ToolStripMenuItem
+    Friend WithEvents mnuNMC As ToolStripMenuItem
+    Friend WithEvents mnu900 As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As ToolStripSeparator
+    Friend WithEvents mnuManual As ToolStripMenuItem
+    Friend WithEvents pbDone As PictureBox
+    Friend WithEvents mnuOptions As ToolStripMenuItem
+    Friend WithEvents btnFace As Button
+
+End Class

@@ -1,0 +1,55 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents pbISP_R2 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbISP_R1 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbISP_T4 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbISP_T3 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbISP_T2 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbISP_T1 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbISP_S4 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbISP_S3 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbISP_S2 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbISP_S1 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblISPRapid As System.Windows.Forms.Label
+    Friend WithEvents lblISPTimed As System.Windows.Forms.Label
+    Friend WithEvents lblISPSlow As System.Windows.Forms.Label
+    Friend WithEvents mnuIntRapidFireMatch As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents gbIntRapidFire As System.Windows.Forms.GroupBox
+    Friend WithEvents cbIRFM_4sAlibi As System.Windows.Forms.CheckBox
+    Friend WithEvents cbIRFM_6sAlibi As System.Windows.Forms.CheckBox
+    Friend WithEvents cbIRFM_8sAlibi As System.Windows.Forms.CheckBox
+    Friend WithEvents pbIRFM_4SA As System.Windows.Forms.PictureBox
+    Friend WithEvents pbIRFM_6SA As System.Windows.Forms.PictureBox
+    Friend WithEvents pbIRFM_8SA As System.Windows.Forms.PictureBox
+    Friend WithEvents pbIRFM_4S2 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbIRFM_4S1 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbIRFM_6S2 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbIRFM_6S1 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbIRFM_8S2 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbIRFM_8S1 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbIRFM_8SS As System.Windows.Forms.PictureBox
+    Friend WithEvents lblIRFM_Sighters As System.Windows.Forms.Label
+    Friend WithEvents lblIRFM_4seconds As System.Windows.Forms.Label
+    Friend WithEvents lblIRFM_6seconds As System.Windows.Forms.Label
+    Friend WithEvents lblIRFM_8seconds As System.Windows.Forms.Label
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuFastPrep As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuZombie As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu50yardTurn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuP100 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lblP100Slow2 As System.Windows.Forms.Label
+    Friend WithEvents pbP100Slow2 As System.Windows.Forms.PictureBox
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsmRZ As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmNRZ As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents pbSF1b As System.Windows.Forms.PictureBox
+    Friend WithEvents pbSF2b As System.Windows.Forms.PictureBox
+    Friend WithEvents mnu5Minx2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmERCRim As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmERCCF As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmASC900 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmZombie As System.Windows.Forms.ToolStripMenuItem
+End Class
