@@ -12,7 +12,7 @@ Partial Public Class Form1
             Dim TotalSeconds As Double
             Dim TimeString As String
             ' Taken before the one-second Pause so that second is included in the count.
-            StartTime = Timer
+            StartTime = DateAndTime.Timer
             Pause(1, "")
             ' Set to "0:01" so the loop condition is not already met. From here the loop counts
             ' elapsed face time upward.
@@ -22,7 +22,7 @@ Partial Public Class Form1
             ' during DoEvents, writes "0:00", or when blnStopTimer is set.
             Do Until (lblRemainingTime.Text = "0:00" Or blnStopTimer = True)
 
-                TotalSeconds = Int(Timer - StartTime)
+                TotalSeconds = Int(DateAndTime.Timer - StartTime)
 
                 TimeString = Int(TotalSeconds / 60) & ":" & (TotalSeconds Mod 60).ToString("00")
 
@@ -51,16 +51,16 @@ Partial Public Class Form1
     ''' soon as blnDoneEarly or blnExitPrep is set, so those flags must be false before a full wait
     ''' is wanted. An empty InState only waits and leaves the labels alone.
     ''' </summary>
-    Public Sub Pause(Seconds As Double, InState As String)
+    Public Sub Pause(Seconds As Double, Optional InState As String = "")
         Dim TimeString As String
         Dim TotalSeconds As Double
 
-        NowTime = Timer
-        Do Until Timer >= NowTime + Seconds
+        NowTime = DateAndTime.Timer
+        Do Until DateAndTime.Timer >= NowTime + Seconds
             If Len(InState) > 0 Then
                 ' Whole seconds left. For example, Seconds = 300 after 0.4 s elapsed gives
                 ' Int(299.6) = 299, which shows as "4:59".
-                TotalSeconds = Int(Seconds - (Timer - NowTime))
+                TotalSeconds = Int(Seconds - (DateAndTime.Timer - NowTime))
 
                 ' On the last pass the remainder can drop below zero, and that is not shown.
                 If TotalSeconds >= 0 Then
@@ -162,7 +162,7 @@ Partial Public Class Form1
     ''' Sends the edge command on a separate thread so the one-second pulse below does not hold up
     ''' the form. TargetImage Nothing leaves the picture as it is.
     ''' </summary>
-    Private Sub Edge(ByRef TargetImage As Image)
+    Private Sub Edge(Optional ByRef TargetImage As Image = Nothing)
         Dim EdgeThread As New System.Threading.Thread(
     Sub()
         Dim MyRS232 As New SerialPort

@@ -119,6 +119,8 @@ Partial Public Class Form1
     ''' Public, so code outside this form can read or set the port name.
     ''' </summary>
     Public MyComPort As String                  'Com Port for this Machine
+    Private StartTime As Double                 'Timer value when the manual face count started
+    Private NowTime As Double                   'Timer value when the running Pause started
 
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
