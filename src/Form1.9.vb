@@ -371,11 +371,165 @@ Partial Public Class Form1
 
     End Function
 
-    Private Sub Form1_Shown(sender As Object, e As EventArgs)
+    Private Sub Form1_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         Initialze()
 
         btnGo.Enabled = False
         btnGo.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' Puts the checked course back to its start: only its board shows, every string ball is
+    ''' yellow and every alibi ball grey with its box cleared, MyState is its first string and the
+    ''' time label shows its prep minutes, which btnPrep_Click reads. The layout is then redone
+    ''' for the board now shown.
+    ''' </summary>
+    Private Sub Initialze()
+        gbNMC.Visible = mnu900.Checked Or mnuNMC.Checked Or mnuP100.Checked
+        gbTimedFire.Visible = mnu900.Checked
+        gbRapidFire.Visible = mnu900.Checked
+        lblSlow1.Visible = mnu900.Checked
+        lblSlowFire2.Visible = mnu900.Checked
+        pbSF1.Visible = mnu900.Checked
+        pbSF2.Visible = mnu900.Checked
+        pbSF1b.Visible = mnu900.Checked And mnu5Minx2.Checked
+        pbSF2b.Visible = mnu900.Checked And mnu5Minx2.Checked
+        ' P100 fires its second slow fire string here, and so does NMC's 5-in-5 x 2 (btnGo state 4).
+        pbP100Slow2.Visible = mnuP100.Checked Or (mnu900.Checked Or mnuNMC.Checked) And mnu5Minx2.Checked
+        lblP100Slow2.Visible = pbP100Slow2.Visible
+        gbIntCFMatch.Visible = mnuIntCFPistolMatch.Checked Or mnuZombie.Checked
+        gbIntlStdPistol.Visible = mnuIntStdPistolMatch.Checked
+        gbIntRapidFire.Visible = mnuIntRapidFireMatch.Checked
+
+        cbNMCTimedAlibi.Checked = False
+        cbNMCRapidAlibi.Checked = False
+        cbTimed1Alibi.Checked = False
+        cbTimed2Alibi.Checked = False
+        cbRapid1Alibi.Checked = False
+        cbRapid2Alibi.Checked = False
+        cbDuelloAlibi.Checked = False
+        cbISP_SA.Checked = False
+        cbISP_TA.Checked = False
+        cbISP_RA.Checked = False
+        cbIRFM_8sAlibi.Checked = False
+        cbIRFM_6sAlibi.Checked = False
+        cbIRFM_4sAlibi.Checked = False
+
+        pbSF1.Image = My.Resources.YellowBall1
+        pbSF1b.Image = My.Resources.YellowBall1
+        pbSF2.Image = My.Resources.YellowBall1
+        pbSF2b.Image = My.Resources.YellowBall1
+        pbNMCSF.Image = My.Resources.YellowBall1
+        pbP100Slow2.Image = My.Resources.YellowBall1
+        pbNMCT1.Image = My.Resources.YellowBall1
+        pbNMCT2.Image = My.Resources.YellowBall1
+        pbNMCTA.Image = My.Resources.GreyBall1
+        pbNMCR1.Image = My.Resources.YellowBall1
+        pbNMCR2.Image = My.Resources.YellowBall1
+        pbNMCRA.Image = My.Resources.GreyBall1
+        pbTFS1.Image = My.Resources.YellowBall1
+        pbTFS2.Image = My.Resources.YellowBall1
+        pbTFT1A.Image = My.Resources.GreyBall1
+        pbTFS3.Image = My.Resources.YellowBall1
+        pbTFS4.Image = My.Resources.YellowBall1
+        pbTFT2A.Image = My.Resources.GreyBall1
+        pbRFS1.Image = My.Resources.YellowBall1
+        pbRFS2.Image = My.Resources.YellowBall1
+        pbRFT1A.Image = My.Resources.GreyBall1
+        pbRFS3.Image = My.Resources.YellowBall1
+        pbRFS4.Image = My.Resources.YellowBall1
+        pbRFT2A.Image = My.Resources.GreyBall1
+        pbIPCSighters.Image = My.Resources.YellowBall1
+        pbIPCS1.Image = My.Resources.YellowBall1
+        pbIPCS2.Image = My.Resources.YellowBall1
+        pbIPCS3.Image = My.Resources.YellowBall1
+        pbIPCS4.Image = My.Resources.YellowBall1
+        pbIPCS5.Image = My.Resources.YellowBall1
+        pbIPCS6.Image = My.Resources.YellowBall1
+        pbDuelloAlibi.Image = My.Resources.GreyBall1
+        pbISP_Sighter.Image = My.Resources.YellowBall1
+        pbISP_S1.Image = My.Resources.YellowBall1
+        pbISP_S2.Image = My.Resources.YellowBall1
+        pbISP_S3.Image = My.Resources.YellowBall1
+        pbISP_S4.Image = My.Resources.YellowBall1
+        pbISP_SA.Image = My.Resources.GreyBall1
+        pbISP_T1.Image = My.Resources.YellowBall1
+        pbISP_T2.Image = My.Resources.YellowBall1
+        pbISP_T3.Image = My.Resources.YellowBall1
+        pbISP_T4.Image = My.Resources.YellowBall1
+        pbISP_TA.Image = My.Resources.GreyBall1
+        pbISP_R1.Image = My.Resources.YellowBall1
+        pbISP_R2.Image = My.Resources.YellowBall1
+        pbISP_R3.Image = My.Resources.YellowBall1
+        pbISP_R4.Image = My.Resources.YellowBall1
+        pbISP_RA.Image = My.Resources.GreyBall1
+        pbIRFM_8SS.Image = My.Resources.YellowBall1
+        pbIRFM_8S1.Image = My.Resources.YellowBall1
+        pbIRFM_8S2.Image = My.Resources.YellowBall1
+        pbIRFM_8SA.Image = My.Resources.GreyBall1
+        pbIRFM_6S1.Image = My.Resources.YellowBall1
+        pbIRFM_6S2.Image = My.Resources.YellowBall1
+        pbIRFM_6SA.Image = My.Resources.GreyBall1
+        pbIRFM_4S1.Image = My.Resources.YellowBall1
+        pbIRFM_4S2.Image = My.Resources.YellowBall1
+        pbIRFM_4SA.Image = My.Resources.GreyBall1
+        pbDone.Visible = False
+        btnGoTo.Text = "Go To..."
+
+        ' rbICFPrecision_CheckedChanged, run by the designer before the form shows, leaves the
+        ' Center Fire precision state and prep behind whatever course is checked.
+        If mnu900.Checked Then
+            MyState = SLOW1
+        ElseIf mnuP100.Checked Then
+            MyState = SLOW2
+        ElseIf mnuNMC.Checked Then
+            MyState = SLOW3
+        ElseIf mnuIntCFPistolMatch.Checked Then
+            rbICFPrecision.Checked = True
+            MyState = ICFPCSight
+        ElseIf mnuIntStdPistolMatch.Checked Then
+            MyState = ISPSight
+        ElseIf mnuIntRapidFireMatch.Checked Then
+            MyState = IRFMSight
+        ElseIf mnuZombie.Checked Then
+            MyState = ZOMBIEONE
+        End If
+        ' Only Zombie shows the duello target pictures from the start; Center Fire shows them
+        ' for its rapid half, through rbICFPrecision_CheckedChanged.
+        pbB37.Visible = mnuZombie.Checked
+        pbDuelloAlibi.Visible = False
+        cbDuelloAlibi.Visible = False
+        cbScream.Visible = mnuZombie.Checked
+        If mnuIntStdPistolMatch.Checked Or mnuIntCFPistolMatch.Checked Then
+            lblRemainingTime.Text = "5:00"
+            btnPrep.Text = "5 Minute Prep"
+        Else
+            lblRemainingTime.Text = "3:00"
+            btnPrep.Text = "3 Minute Prep"
+        End If
+
+        btnPrep.Visible = True
+        btnPrep.Enabled = True
+        btnSkipPrep.Visible = True
+        btnSkipPrep.Enabled = True
+        btnSkipPrep.Text = "Skip Prep"
+        btnGo.Visible = True
+        btnGo.Enabled = False
+        btnMasterReset.Visible = True
+        btnGoTo.Visible = True
+        btnPause.Visible = False
+        btnDoneEarly.Visible = False
+        btnEdge.Visible = True
+        btnFace.Visible = True
+        btnEdge.Enabled = True
+        btnFace.Enabled = True
+
+        HorizontalScale()
+        VerticalScale()
+    End Sub
+
+    Private Sub btnMasterReset_Click(sender As Object, e As EventArgs) Handles btnMasterReset.Click
+        Initialze()
     End Sub
 
     Private Sub mnuCOMPort_Click(sender As Object, e As EventArgs) Handles mnuCOMPort.Click
@@ -390,7 +544,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Sends a face command as the form closes.
     ''' </summary>
-    Private Sub Form1_Closed(sender As Object, e As EventArgs)
+    Private Sub Form1_Closed(sender As Object, e As EventArgs) Handles Me.Closed
 
         Dim x As Image = My.Resources.B37TargetFace
         Face(x)
