@@ -182,6 +182,9 @@ Partial Public Class Form1
             ' again once the pause returns.
             Pause(150 + AddFaceTime, "150 Second String")
             btnDoneEarly.Visible = False
+            ' Cleared again, as DoIt and DoInternational do, so a Done Early press does not cut the
+            ' next strings' waits short.
+            blnDoneEarly = False
         ElseIf MyState <= ISPTA Then
             Pause(20 + AddFaceTime, "Timed Fire String")
         Else
