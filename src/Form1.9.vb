@@ -407,7 +407,6 @@ Partial Public Class Form1
         cbTimed2Alibi.Checked = False
         cbRapid1Alibi.Checked = False
         cbRapid2Alibi.Checked = False
-        cbDuelloAlibi.Checked = False
         cbISP_SA.Checked = False
         cbISP_TA.Checked = False
         cbISP_RA.Checked = False
@@ -439,14 +438,6 @@ Partial Public Class Form1
         pbRFS3.Image = My.Resources.YellowBall1
         pbRFS4.Image = My.Resources.YellowBall1
         pbRFT2A.Image = My.Resources.GreyBall1
-        pbIPCSighters.Image = My.Resources.YellowBall1
-        pbIPCS1.Image = My.Resources.YellowBall1
-        pbIPCS2.Image = My.Resources.YellowBall1
-        pbIPCS3.Image = My.Resources.YellowBall1
-        pbIPCS4.Image = My.Resources.YellowBall1
-        pbIPCS5.Image = My.Resources.YellowBall1
-        pbIPCS6.Image = My.Resources.YellowBall1
-        pbDuelloAlibi.Image = My.Resources.GreyBall1
         pbISP_Sighter.Image = My.Resources.YellowBall1
         pbISP_S1.Image = My.Resources.YellowBall1
         pbISP_S2.Image = My.Resources.YellowBall1
@@ -474,55 +465,36 @@ Partial Public Class Form1
         pbIRFM_4S2.Image = My.Resources.YellowBall1
         pbIRFM_4SA.Image = My.Resources.GreyBall1
         pbDone.Visible = False
-        btnGoTo.Text = "Go To..."
 
-        ' rbICFPrecision_CheckedChanged, run by the designer before the form shows, leaves the
-        ' Center Fire precision state and prep behind whatever course is checked.
+        ' The Center Fire reset, to its precision half, also puts back the Go To text and the
+        ' buttons that every course shares; the other courses then take their own state and prep.
+        rbICFPrecision.Checked = True
+        rbICFPrecision_CheckedChanged(rbICFPrecision, EventArgs.Empty)
         If mnu900.Checked Then
             MyState = SLOW1
         ElseIf mnuP100.Checked Then
             MyState = SLOW2
         ElseIf mnuNMC.Checked Then
             MyState = SLOW3
-        ElseIf mnuIntCFPistolMatch.Checked Then
-            rbICFPrecision.Checked = True
-            MyState = ICFPCSight
         ElseIf mnuIntStdPistolMatch.Checked Then
             MyState = ISPSight
         ElseIf mnuIntRapidFireMatch.Checked Then
             MyState = IRFMSight
         ElseIf mnuZombie.Checked Then
             MyState = ZOMBIEONE
+            ' Zombie shows the duello target pictures from the start.
+            pbB37.Visible = True
         End If
-        ' Only Zombie shows the duello target pictures from the start; Center Fire shows them
-        ' for its rapid half, through rbICFPrecision_CheckedChanged.
-        pbB37.Visible = mnuZombie.Checked
-        pbDuelloAlibi.Visible = False
-        cbDuelloAlibi.Visible = False
         cbScream.Visible = mnuZombie.Checked
-        If mnuIntStdPistolMatch.Checked Or mnuIntCFPistolMatch.Checked Then
-            lblRemainingTime.Text = "5:00"
-            btnPrep.Text = "5 Minute Prep"
-        Else
+        If Not mnuIntStdPistolMatch.Checked And Not mnuIntCFPistolMatch.Checked Then
             lblRemainingTime.Text = "3:00"
             btnPrep.Text = "3 Minute Prep"
         End If
-
-        btnPrep.Visible = True
-        btnPrep.Enabled = True
-        btnSkipPrep.Visible = True
-        btnSkipPrep.Enabled = True
         btnSkipPrep.Text = "Skip Prep"
         btnGo.Visible = True
-        btnGo.Enabled = False
         btnMasterReset.Visible = True
         btnGoTo.Visible = True
-        btnPause.Visible = False
         btnDoneEarly.Visible = False
-        btnEdge.Visible = True
-        btnFace.Visible = True
-        btnEdge.Enabled = True
-        btnFace.Enabled = True
 
         HorizontalScale()
         VerticalScale()
