@@ -157,9 +157,9 @@ Partial Public Class Form1
                     MyState = ICFRPA
                     pbDuelloAlibi.Image = My.Resources.GreenBall1
                 Else
-                    ' 21 is the finished value for every course. The trailing Else branches send
+                    ' DONE is the finished value for every course. The trailing Else branches send
                     ' any state this course does not handle there too.
-                    MyState = 21
+                    MyState = DONE
                     lblRemainingTime.Text = ""
                     pbDone.Visible = True
                 End If
@@ -167,13 +167,13 @@ Partial Public Class Form1
                 DoDuello(ICFRPA)
                 pbDuelloAlibi.Image = My.Resources.GreyBall1
                 lblRemainingTime.Text = ""
-                MyState = 21
+                MyState = DONE
                 pbDone.Visible = True
             Else
                 ' Fallback for a state this course does not handle, such as one left from another
                 ' course. It fires nothing and just shows done.
                 lblRemainingTime.Text = "3:00"
-                MyState = 21
+                MyState = DONE
                 pbDone.Visible = True
             End If
         ElseIf mnuIntStdPistolMatch.Checked Then
@@ -298,18 +298,18 @@ Partial Public Class Form1
                     MyState = ISPRA
                 Else
                     lblRemainingTime.Text = "0:00"
-                    MyState = 21
+                    MyState = DONE
                     pbDone.Visible = True
                 End If
             ElseIf MyState = ISPRA Then
                 DoISP(ISPRA)
                 pbISP_RA.Image = My.Resources.GreyBall1
                 lblRemainingTime.Text = "0:00"
-                MyState = 21
+                MyState = DONE
                 pbDone.Visible = True
             Else
                 lblRemainingTime.Text = "0:00"
-                MyState = 21
+                MyState = DONE
                 pbDone.Visible = True
             End If
         ElseIf mnuIntRapidFireMatch.Checked Then
@@ -392,14 +392,14 @@ Partial Public Class Form1
                     MyState = IRFM4SA
                 Else
                     lblRemainingTime.Text = "0:00"
-                    MyState = 21
+                    MyState = DONE
                     pbDone.Visible = True
                 End If
             ElseIf MyState = IRFM4SA Then
                 DoIRFM(IRFM4SA)
                 pbIRFM_4SA.Image = My.Resources.GreyBall1
                 lblRemainingTime.Text = "0:00"
-                MyState = 21
+                MyState = DONE
                 pbDone.Visible = True
             End If
         ElseIf mnuZombie.Checked Then
@@ -569,9 +569,8 @@ Partial Public Class Form1
             DoIt(16)
             Alibi(16)
             pbNMCR2.Image = My.Resources.GreyBall1
-            ' When the rapid alibi is wanted, MyState becomes 21 without pbDone. In this course 21
-            ' is also the state that fires the rapid alibi string, in the MyState = 21 branch
-            ' below.
+            ' When the rapid alibi is wanted, MyState becomes 21 (NMRFA) without pbDone. That is
+            ' the state that fires the rapid alibi string, in the MyState = 21 branch below.
             If cbNMCRapidAlibi.Checked Then
                 pbNMCRA.Image = My.Resources.GreenBall1
                 lblRemainingTime.Text = "0:10"
@@ -590,14 +589,13 @@ Partial Public Class Form1
                     Pause(1, "")
                     My.Computer.Audio.Play(My.Resources.raw_MakeSafe, AudioPlayMode.WaitToComplete)
                     lblRemainingTime.Text = "3:00"
-                    MyState = 21
+                    MyState = DONE
                     pbDone.Visible = True
                 End If
             End If
         ElseIf MyState = 21 Then
             ' Fires the NMC rapid alibi string, then either moves on to the mnu900 strings or
-            ' finishes. The finished value is also 21, so any later press in this course enters
-            ' this branch as well.
+            ' finishes.
             DoIt(21)
             pbNMCRA.Image = My.Resources.GreyBall1
             If mnu900.Checked Then
@@ -610,7 +608,7 @@ Partial Public Class Form1
                 Pause(1, "")
                 My.Computer.Audio.Play(My.Resources.raw_MakeSafe, AudioPlayMode.WaitToComplete)
                 lblRemainingTime.Text = "3:00"
-                MyState = 21
+                MyState = DONE
                 pbDone.Visible = True
             End If
         ElseIf MyState = 8 Then
@@ -725,7 +723,7 @@ Partial Public Class Form1
                 My.Computer.Audio.Play(My.Resources.raw_MakeSafe, AudioPlayMode.WaitToComplete)
                 ' End of the 900 course. Like the other DoIt finishes, the label shows 3:00.
                 lblRemainingTime.Text = "3:00"
-                MyState = 21
+                MyState = DONE
                 pbDone.Visible = True
             End If
         ElseIf MyState = RF2A Then
@@ -734,11 +732,11 @@ Partial Public Class Form1
             My.Computer.Audio.Play(My.Resources.raw_MakeSafe, AudioPlayMode.WaitToComplete)
             pbRFT2A.Image = My.Resources.GreyBall1
             lblRemainingTime.Text = "3:00"
-            MyState = 21
+            MyState = DONE
             pbDone.Visible = True
         Else
             lblRemainingTime.Text = "3:00"
-            MyState = 21
+            MyState = DONE
             pbDone.Visible = True
         End If
         End If

@@ -293,9 +293,9 @@ Partial Public Class Form1
         mnu5Minx2.Checked = False
         lblSlow1.Text = "Slow Fire 1"
         lblSlowFire2.Text = "Slow Fire 2"
-        ' State 21 always shows "3:00". States 2 and 4 show the slow-fire time. Any other state
+        ' DONE always shows "3:00". States 2 and 4 show the slow-fire time. Any other state
         ' keeps the current label.
-        If MyState = 21 Then
+        If MyState = DONE Then
             lblRemainingTime.Text = "3:00"
         ElseIf MyState = 2 Or MyState = 4 Then
             lblRemainingTime.Text = "5:00"
@@ -311,7 +311,7 @@ Partial Public Class Form1
         lblSlow1.Text = "Slow Fire 1:2"
         lblSlowFire2.Text = "Slow Fire 3:4"
 
-        If MyState = 21 Then
+        If MyState = DONE Then
             lblRemainingTime.Text = "3:00"
         ElseIf MyState = 2 Or MyState = 4 Then
             lblRemainingTime.Text = "5:00"
@@ -327,7 +327,7 @@ Partial Public Class Form1
         lblSlowFire2.Text = "Slow Fire 2"
         lblSlow1.Text = "Slow Fire 1"
 
-        If MyState = 21 Then
+        If MyState = DONE Then
             lblRemainingTime.Text = "3:00"
         ElseIf MyState = 2 Or MyState = 4 Then
             ' The ten-minute option shows "10:00" for states 2 and 4.

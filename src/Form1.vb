@@ -100,7 +100,7 @@ Partial Public Class Form1
     Private Const ZOMBIESIX As Integer = 405
     Private Const ZOMBIESEVEN As Integer = 406
     Private Const ZOMBIEEIGHT As Integer = 407
-    Private Const DONE As Integer = 21          'Match is Over
+    Private Const DONE As Integer = 999         'Match is Over, outside every course's block
     ''' <summary>
     ''' Kept as a Double so a fractional extension can be added to the face time.
     ''' </summary>
