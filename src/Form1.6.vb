@@ -263,13 +263,13 @@ Partial Public Class Form1
             Pause(10 + AddFaceTime, "Rapid Fire: ")
         End If
         tsStatus.Text = "Cease Fire!"
-        If CurrentState > 4 Or mnu50yardTurn.Checked = True Then
+        If CurrentState > 5 Or mnu50yardTurn.Checked = True Then
             Call Edge(Nothing)
         End If
 
         If mnuHornOn.Checked = True And blnDoneEarly = False Then
             My.Computer.Audio.Play(My.Resources._11_horn, AudioPlayMode.WaitToComplete)
-        ElseIf CurrentState <= 4 And blnDoneEarly = False And mnu50yardTurn.Checked = False Then
+        ElseIf CurrentState <= 5 And blnDoneEarly = False And mnu50yardTurn.Checked = False Then
             My.Computer.Audio.Play(My.Resources.raw_CeaseFire, AudioPlayMode.WaitToComplete)
         End If
         ' Cleared again so the next string starts with no done-early mark.

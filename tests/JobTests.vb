@@ -67,6 +67,16 @@ Public Class JobTests
             Assert.Equal({"FF 01 01", "FF 01 00", "FF 01 01"}, Commands.Select(Function(c) c.Text))
             Assert.InRange((Commands(2).At - Commands(1).At).TotalSeconds, 9.8, 10.6)
             Assert.Equal(("grey", True, "3:00", True), (Range.Colour(F.pbNMCR2), F.pbDone.Visible, F.lblRemainingTime.Text, F.btnGo.Enabled))
+            F.btnGo.PerformClick()
+            Assert.Equal((3, 0, True), (R.Asked.Count, Board.Take().Length, F.pbDone.Visible))
+            F.mnuP100.PerformClick()
+            Range.Click(F.pbP100Slow2)
+            F.btnGoTo.PerformClick()
+            R.WhenReady(Function() F.btnDoneEarly.Visible, Sub() F.btnDoneEarly.PerformClick())
+            F.btnGo.PerformClick()
+            R.Wait(0.5)
+            Assert.Equal({"Is the line ready?", "Is the Line done early?"}, R.Asked.Skip(3))
+            Assert.Empty(Board.Take())
         End Using
     End Sub
 
