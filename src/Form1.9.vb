@@ -617,7 +617,7 @@ Partial Public Class Form1
             lblRemainingTime.Text = "0:08"
         ElseIf MyState = ISPSight Then
             lblRemainingTime.Text = "2:30"
-        ElseIf mnu5MinSlowFire.Checked Or MyState = ICFPCSight Then
+        ElseIf mnu5MinSlowFire.Checked Or mnu5Minx2.Checked Or MyState = ICFPCSight Then
             lblRemainingTime.Text = "5:00"
         Else
             lblRemainingTime.Text = "10:00"

@@ -47,6 +47,10 @@ Public Class JobTests
             F.mnuNMC.PerformClick()
             F.btnSkipPrep.PerformClick()
             Assert.Equal((True, False, "green", "10:00"), (F.btnGo.Enabled, F.btnSkipPrep.Visible, Range.Colour(F.pbNMCSF), F.lblRemainingTime.Text))
+            F.mnu5Minx2.PerformClick()
+            R.WhenReady(Function() F.lblRemainingTime.Text = "2:58", Sub() F.btnSkipPrep.PerformClick())
+            F.btnPrep.PerformClick()
+            Assert.Equal(("green", "5:00"), (Range.Colour(F.pbNMCSF), F.lblRemainingTime.Text))
         End Using
     End Sub
 
