@@ -194,7 +194,7 @@ Partial Public Class Form1
 
                     MyRS232.Write(Op1, 0, 3)
                     ' Holds the first state for one second before the second write.
-                    Pause(1, "")
+                    Thread.Sleep(1000)
                     MyRS232.Write(Op2, 0, 3)
                 End If
                 MyRS232.Close()
@@ -237,7 +237,7 @@ Partial Public Class Form1
 
                     MyRS232.Write(Op2, 0, 3)
                     ' Holds the 1 for one second before returning to 0.
-                    Pause(1, "")
+                    Thread.Sleep(1000)
                     MyRS232.Write(Op3, 0, 3)
                 End If
                 MyRS232.Close()

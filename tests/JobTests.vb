@@ -210,7 +210,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub DoneEarly_AsksFirst_ThenEndsTheSlowFireString()
-        Using R As New Range()
+        Using R As New Range(), Board As New RelayBoard("/dev/ttyUSB17")
             Dim F As Form1 = R.Form
             F.btnSkipPrep.PerformClick()
             R.Answer("Yes", "No")
@@ -219,6 +219,19 @@ Public Class JobTests
             F.btnGo.PerformClick()
             Assert.Equal({"Is the line ready?", "Is the Line done early?", "Is the Line done early?"}, R.Asked)
             Assert.Equal(("grey", "green", "10:00", False), (Range.Colour(F.pbSF1), Range.Colour(F.pbSF2), F.lblRemainingTime.Text, F.btnDoneEarly.Visible))
+            R.ChoosePort(Board.Port)
+            F.tsmNRZ.PerformClick()
+            F.mnu50yardTurn.PerformClick()
+            R.WhenReady(Function() F.btnDoneEarly.Visible, Sub() F.btnDoneEarly.PerformClick())
+            F.btnGo.PerformClick()
+            R.Wait(1.5)
+            Dim Commands = Board.TakeTimed()
+            Dim Face = Commands.Where(Function(c) c.Text.StartsWith("FF 01")).ToArray()
+            Dim Edge = Commands.Where(Function(c) c.Text.StartsWith("FF 02")).ToArray()
+            Assert.Equal({"FF 01 01", "FF 01 00", "FF 02 01", "FF 02 00", "FF 02 01", "FF 02 00"}, Face.Concat(Edge).Select(Function(c) c.Text))
+            For Each Pulse In {(Face(0), Face(1)), (Edge(0), Edge(1)), (Edge(2), Edge(3))}
+                Assert.InRange((Pulse.Item2.At - Pulse.Item1.At).TotalSeconds, 0.9, 1.5)
+            Next
         End Using
     End Sub
 
