@@ -197,9 +197,10 @@ Partial Public Class Form1
                     Thread.Sleep(1000)
                     MyRS232.Write(Op2, 0, 3)
                 End If
-                MyRS232.Close()
             End If
         Catch
+        Finally
+            MyRS232.Close()
         End Try
     End Sub)
         ' With no port chosen nothing is sent, but the picture still changes.
@@ -240,9 +241,10 @@ Partial Public Class Form1
                     Thread.Sleep(1000)
                     MyRS232.Write(Op3, 0, 3)
                 End If
-                MyRS232.Close()
             End If
         Catch
+        Finally
+            MyRS232.Close()
         End Try
 
     End Sub)
