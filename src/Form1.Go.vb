@@ -430,29 +430,29 @@ Partial Public Class Form1
                 btnFace.Visible = True
             End If
         Else
-        ' Default course. Here the label is set before DoIt(0), so the first slow-fire time shows
+        ' Default course. Here the label is set before DoIt(SLOW1), so the first slow-fire time shows
         ' while that string runs. It reads 5:00 when mnu5MinSlowFire or mnu5Minx2 is checked,
         ' otherwise 10:00.
-        If MyState = 0 Then
+        If MyState = SLOW1 Then
             If mnu5MinSlowFire.Checked = True Or mnu5Minx2.Checked Then
                 lblRemainingTime.Text = "5:00"
             Else
                 lblRemainingTime.Text = "10:00"
             End If
-            DoIt(0)
+            DoIt(SLOW1)
             ' Every slow-fire string ends with a one-second pause and the make-safe announcement.
             ' WaitToComplete blocks until the sound finishes, so the indicators move only
             ' afterwards.
             Pause(1, "")
             My.Computer.Audio.Play(My.Resources.raw_MakeSafe, AudioPlayMode.WaitToComplete)
             pbSF1.Image = My.Resources.GreyBall1
-            ' With mnu5Minx2 the slow-fire states run 0, 1, 2, 3, 4, 5, which is six strings.
-            ' Otherwise they run 0, 2, 4, which is three strings. Timed fire then starts at state
-            ' 6.
+            ' With mnu5Minx2 the slow-fire states run SLOW1, SLOW1B, SLOW2, SLOW2B, SLOW3, SLOW3B,
+            ' which is six strings. Otherwise they run SLOW1, SLOW2, SLOW3, which is three strings.
+            ' Timed fire then starts at NMTF1.
             If mnu5Minx2.Checked Then
                 pbSF1b.Image = My.Resources.GreenBall1
                 lblRemainingTime.Text = "5:00"
-                MyState = 1
+                MyState = SLOW1B
             Else
                 pbSF2.Image = My.Resources.GreenBall1
                 If mnu5MinSlowFire.Checked Then
@@ -460,84 +460,84 @@ Partial Public Class Form1
                 Else
                     lblRemainingTime.Text = "10:00"
                 End If
-                MyState = 2
+                MyState = SLOW2
             End If
-        ElseIf MyState = 1 Then
-            DoIt(1)
+        ElseIf MyState = SLOW1B Then
+            DoIt(SLOW1B)
             Pause(1, "")
             My.Computer.Audio.Play(My.Resources.raw_MakeSafe, AudioPlayMode.WaitToComplete)
             pbSF1b.Image = My.Resources.GreyBall1
             pbSF2.Image = My.Resources.GreenBall1
             lblRemainingTime.Text = "5:00"
-            MyState = 2
-        ElseIf MyState = 2 Then
-            DoIt(2)
+            MyState = SLOW2
+        ElseIf MyState = SLOW2 Then
+            DoIt(SLOW2)
             Pause(1, "")
             My.Computer.Audio.Play(My.Resources.raw_MakeSafe, AudioPlayMode.WaitToComplete)
             ' With mnuP100, the third slow string is shown on pbP100Slow2 instead of pbNMCSF. It
-            ' is still fired as state 4, and the else branch there greys pbP100Slow2.
+            ' is still fired as state SLOW3, and the else branch there greys pbP100Slow2.
             If mnuP100.Checked Then
                 pbNMCSF.Image = My.Resources.GreyBall1
                 pbP100Slow2.Image = My.Resources.GreenBall1
-                MyState = 4
+                MyState = SLOW3
             ElseIf mnu5Minx2.Checked Then
                 pbSF2.Image = My.Resources.GreyBall1
                 pbSF2b.Image = My.Resources.GreenBall1
-                MyState = 3
+                MyState = SLOW2B
             Else
                 pbSF2.Image = My.Resources.GreyBall1
                 pbNMCSF.Image = My.Resources.GreenBall1
-                MyState = 4
+                MyState = SLOW3
             End If
             If mnu5MinSlowFire.Checked = True Or mnu5Minx2.Checked Then
                 lblRemainingTime.Text = "5:00"
             Else
                 lblRemainingTime.Text = "10:00"
             End If
-        ElseIf MyState = 3 Then
-            DoIt(3)
+        ElseIf MyState = SLOW2B Then
+            DoIt(SLOW2B)
             Pause(1, "")
             My.Computer.Audio.Play(My.Resources.raw_MakeSafe, AudioPlayMode.WaitToComplete)
             pbSF2b.Image = My.Resources.GreyBall1
             pbNMCSF.Image = My.Resources.GreenBall1
             lblRemainingTime.Text = "5:00"
-            MyState = 4
-        ElseIf MyState = 4 Then
-            DoIt(4)
+            MyState = SLOW3
+        ElseIf MyState = SLOW3 Then
+            DoIt(SLOW3)
             Pause(1, "")
             My.Computer.Audio.Play(My.Resources.raw_MakeSafe, AudioPlayMode.WaitToComplete)
             pbNMCSF.Image = My.Resources.GreyBall1
             If mnu5Minx2.Checked Then
                 pbP100Slow2.Image = My.Resources.GreenBall1
                 lblRemainingTime.Text = "5:00"
-                MyState = 5
+                MyState = SLOW3B
             Else
                 pbP100Slow2.Image = My.Resources.GreyBall1
                 pbNMCT1.Image = My.Resources.GreenBall1
                 lblRemainingTime.Text = "0:20"
-                MyState = 6
+                MyState = NMTF1
 
             End If
-        ElseIf MyState = 5 Then
-            DoIt(5)
+        ElseIf MyState = SLOW3B Then
+            DoIt(SLOW3B)
             Pause(1, "")
             My.Computer.Audio.Play(My.Resources.raw_MakeSafe, AudioPlayMode.WaitToComplete)
             pbP100Slow2.Image = My.Resources.GreyBall1
             pbNMCT1.Image = My.Resources.GreenBall1
             lblRemainingTime.Text = "0:20"
-            MyState = 6
-        ElseIf MyState = 6 Then
-            ' Timed strings 6 and 7 run back to back with no make-safe between them. The
+            MyState = NMTF1
+        ElseIf MyState = NMTF1 Then
+            ' Timed strings NMTF1 and NMTF2 run back to back with no make-safe between them. The
             ' announcement comes only after the pair, or after its alibi.
-            DoIt(6)
+            DoIt(NMTF1)
             pbNMCT1.Image = My.Resources.GreyBall1
             pbNMCT2.Image = My.Resources.GreenBall1
-            Alibi(6)
+            Alibi(NMTF1)
             lblRemainingTime.Text = "0:20"
-            MyState = 7
-        ElseIf MyState = 7 Then
-            DoIt(7)
-            Alibi(7)
+            MyState = NMTF2
+        ElseIf MyState = NMTF2 Then
+            DoIt(NMTF2)
+            Alibi(NMTF2)
             pbNMCT2.Image = My.Resources.GreyBall1
             If cbNMCTimedAlibi.Checked Then
                 pbNMCTA.Image = My.Resources.GreenBall1
@@ -564,27 +564,26 @@ Partial Public Class Form1
             pbNMCR1.Image = My.Resources.GreyBall1
             pbNMCR2.Image = My.Resources.GreenBall1
             lblRemainingTime.Text = "0:10"
-            MyState = 16
-        ElseIf MyState = 16 Then
-            DoIt(16)
-            Alibi(16)
+            MyState = NMRF2
+        ElseIf MyState = NMRF2 Then
+            DoIt(NMRF2)
+            Alibi(NMRF2)
             pbNMCR2.Image = My.Resources.GreyBall1
-            ' When the rapid alibi is wanted, MyState becomes 21 (NMRFA) without pbDone. That is
-            ' the state that fires the rapid alibi string, in the MyState = 21 branch below.
+            ' When the rapid alibi is wanted, MyState becomes NMRFA without pbDone. That is the
+            ' state that fires the rapid alibi string, in the MyState = NMRFA branch below.
             If cbNMCRapidAlibi.Checked Then
                 pbNMCRA.Image = My.Resources.GreenBall1
                 lblRemainingTime.Text = "0:10"
-                MyState = 21
+                MyState = NMRFA
             Else
-                ' With mnu900 the match continues with timed strings 8, 9, TF3 and TF4, then rapid
-                ' strings RF1 to RF4. Each pair has an optional alibi. Without mnu900 the course
-                ' ends here.
+                ' With mnu900 the match continues with timed strings TF1 to TF4, then rapid strings
+                ' RF1 to RF4. Each pair has an optional alibi. Without mnu900 the course ends here.
                 If mnu900.Checked Then
                     Pause(1, "")
                     My.Computer.Audio.Play(My.Resources.raw_MakeSafe, AudioPlayMode.WaitToComplete)
                     pbTFS1.Image = My.Resources.GreenBall1
                     lblRemainingTime.Text = "0:20"
-                    MyState = 8
+                    MyState = TF1
                 Else
                     Pause(1, "")
                     My.Computer.Audio.Play(My.Resources.raw_MakeSafe, AudioPlayMode.WaitToComplete)
@@ -593,17 +592,17 @@ Partial Public Class Form1
                     pbDone.Visible = True
                 End If
             End If
-        ElseIf MyState = 21 Then
+        ElseIf MyState = NMRFA Then
             ' Fires the NMC rapid alibi string, then either moves on to the mnu900 strings or
             ' finishes.
-            DoIt(21)
+            DoIt(NMRFA)
             pbNMCRA.Image = My.Resources.GreyBall1
             If mnu900.Checked Then
                 Pause(1, "")
                 My.Computer.Audio.Play(My.Resources.raw_MakeSafe, AudioPlayMode.WaitToComplete)
                 pbTFS1.Image = My.Resources.GreenBall1
                 lblRemainingTime.Text = "0:20"
-                MyState = 8
+                MyState = TF1
             Else
                 Pause(1, "")
                 My.Computer.Audio.Play(My.Resources.raw_MakeSafe, AudioPlayMode.WaitToComplete)
@@ -611,18 +610,18 @@ Partial Public Class Form1
                 MyState = DONE
                 pbDone.Visible = True
             End If
-        ElseIf MyState = 8 Then
-            DoIt(8)
-            Alibi(8)
+        ElseIf MyState = TF1 Then
+            DoIt(TF1)
+            Alibi(TF1)
             pbTFS1.Image = My.Resources.GreyBall1
             pbTFS2.Image = My.Resources.GreenBall1
             lblRemainingTime.Text = "0:20"
-            MyState = 9
-        ElseIf MyState = 9 Then
-            DoIt(9)
+            MyState = TF2
+        ElseIf MyState = TF2 Then
+            DoIt(TF2)
             ' As with NMC timed fire, make-safe is played only after each pair of strings or its
             ' alibi, never between the two strings of a pair.
-            Alibi(9)
+            Alibi(TF2)
             pbTFS2.Image = My.Resources.GreyBall1
             If cbTimed1Alibi.Checked Then
                 pbTFT1A.Image = My.Resources.GreenBall1

@@ -59,7 +59,7 @@ Partial Public Class Form1
             If Temp = "Go To Slow Fire 1 part 2" Then
                 pbSF1b.Image = My.Resources.Resources.GreenBall1
                 lblRemainingTime.Text = "5:00"
-                MyState = 1
+                MyState = SLOW1B
             Else
                 pbSF1b.Image = My.Resources.Resources.GreyBall1
                 If Temp = "Go To Slow Fire 2" Then
@@ -72,15 +72,13 @@ Partial Public Class Form1
                     Else
                         lblRemainingTime.Text = "10:00"
                     End If
-                    ' These four slow fire targets use literal states 1, 2, 3 and 2. The literal
-                    ' must agree with the state numbers that the timing code acts on.
-                    MyState = 2
+                    MyState = SLOW2
                 Else
                     pbSF2.Image = My.Resources.Resources.GreyBall1
                     If Temp = "Go To Slow Fire 2 part 2" Then
                         pbSF2b.Image = My.Resources.Resources.GreenBall1
                         lblRemainingTime.Text = "5:00"
-                        MyState = 3
+                        MyState = SLOW2B
                     Else
                         pbSF2b.Image = My.Resources.Resources.GreyBall1
                         If Temp = "Go To P100 Slow Fire" Then
@@ -91,9 +89,9 @@ Partial Public Class Form1
                                 lblRemainingTime.Text = "10:00"
                             End If
                             ' This is the same state value as "Go To Slow Fire 2". Code keyed on
-                            ' MyState = 2 runs the same way for both targets, and only the ball
+                            ' MyState = SLOW2 runs the same way for both targets, and only the ball
                             ' shown differs.
-                            MyState = 2
+                            MyState = SLOW2
                         Else
                             pbSF2.Image = My.Resources.Resources.GreyBall1
                             If Temp = "Go To NMC Slow Fire" Then
@@ -104,9 +102,9 @@ Partial Public Class Form1
                                     lblRemainingTime.Text = "10:00"
                                 End If
                                 ' The NMC slow fire target uses the same ball as the P100 slow
-                                ' fire target above but a different state, 4. The ball alone does
-                                ' not tell the two apart.
-                                MyState = 4
+                                ' fire target above but a different state, SLOW3. The ball alone
+                                ' does not tell the two apart.
+                                MyState = SLOW3
                             Else
                                 pbNMCSF.Image = My.Resources.Resources.GreyBall1
                                 If Temp = "Go To P100 Slow Fire 2" Then
@@ -116,7 +114,7 @@ Partial Public Class Form1
                                     Else
                                         lblRemainingTime.Text = "10:00"
                                     End If
-                                    MyState = 5
+                                    MyState = SLOW3B
                                 Else
                                     pbP100Slow2.Image = My.Resources.Resources.GreyBall1
                                     ' The NMC and P100 labels for the same timed or rapid string
@@ -127,13 +125,13 @@ Partial Public Class Form1
                                         ' National timed fire strings show 0:20 and rapid fire
                                         ' strings show 0:10, in m:ss like the slow fire times.
                                         lblRemainingTime.Text = "0:20"
-                                        MyState = 6
+                                        MyState = NMTF1
                                     Else
                                         pbNMCT1.Image = My.Resources.Resources.GreyBall1
                                         If Temp = "Go To NMC TF String 2" Or Temp = "Go To P100 TF String 2" Then
                                             pbNMCT2.Image = My.Resources.Resources.GreenBall1
                                             lblRemainingTime.Text = "0:20"
-                                            MyState = 7
+                                            MyState = NMTF2
                                         Else
                                             pbNMCT2.Image = My.Resources.Resources.GreyBall1
                                             If Temp = "Go To NMC TF Alibi String" Or Temp = "Go To P100 TF Alibi String" Then
@@ -155,18 +153,14 @@ Partial Public Class Form1
                                                     If Temp = "Go To NMC RF String 2" Or Temp = "Go To P100 RF String 2" Then
                                                         pbNMCR2.Image = My.Resources.Resources.GreenBall1
                                                         lblRemainingTime.Text = "0:10"
-                                                        ' State values here mix named constants (NMTFA,
-                                                        ' NMRF1) and literals (16, 21). A literal must equal
-                                                        ' the constant the timing code expects for that
-                                                        ' string.
-                                                        MyState = 16
+                                                        MyState = NMRF2
                                                     Else
                                                         pbNMCR2.Image = My.Resources.Resources.GreyBall1
                                                         If Temp = "Go To NMC RF Alibi String" Or Temp = "Go To P100 RF Alibi String" Then
                                                             cbNMCRapidAlibi.Checked = True
                                                             pbNMCRA.Image = My.Resources.Resources.GreenBall1
                                                             lblRemainingTime.Text = "0:10"
-                                                            MyState = 21
+                                                            MyState = NMRFA
                                                         Else
                                                             pbNMCRA.Image = My.Resources.Resources.GreyBall1
                                                             ' These are the separate timed and rapid fire stages
@@ -176,13 +170,13 @@ Partial Public Class Form1
                                                             If Temp = "Go To Timed Fire String 1" Then
                                                                 pbTFS1.Image = My.Resources.Resources.GreenBall1
                                                                 lblRemainingTime.Text = "0:20"
-                                                                MyState = 8
+                                                                MyState = TF1
                                                             Else
                                                                 pbTFS1.Image = My.Resources.Resources.GreyBall1
                                                                 If Temp = "Go To Timed Fire String 2" Then
                                                                     pbTFS2.Image = My.Resources.Resources.GreenBall1
                                                                     lblRemainingTime.Text = "0:20"
-                                                                    MyState = 9
+                                                                    MyState = TF2
                                                                 Else
                                                                     pbTFS2.Image = My.Resources.Resources.GreyBall1
                                                                     If Temp = "Go To Timed Fire Alibi String 1" Then

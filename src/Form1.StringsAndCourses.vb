@@ -7,8 +7,8 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Runs one whole string on the UI thread. Every Play waits until the sound ends, and the form
-    ''' only responds inside the waits. The state picks the announcements: slow fire is 0 to 5,
-    ''' timed and rapid fire are above.
+    ''' only responds inside the waits. The state picks the announcements: slow fire is SLOW1 to
+    ''' SLOW3B, timed and rapid fire are above.
     ''' </summary>
     Private Sub DoIt(ByVal CurrentState As Integer)
         tsStatus.Text = "This will be your next string"
@@ -20,7 +20,7 @@ Partial Public Class Form1
         btnFace.Visible = False
         Call Pause(0.1, "")
 
-        If CurrentState = 0 Then
+        If CurrentState = SLOW1 Then
             If mnu5Minx2.Checked Then
                 My.Computer.Audio.Play(My.Resources.raw_SlowFire5x5, AudioPlayMode.WaitToComplete)
             ElseIf mnu10MinSlowFire.Checked Then
@@ -36,14 +36,14 @@ Partial Public Class Form1
             Call Pause(0.1, "")
             My.Computer.Audio.Play(My.Resources.raw_FirstSlowLoad, AudioPlayMode.WaitToComplete)
 
-        ElseIf CurrentState = 1 Then
+        ElseIf CurrentState = SLOW1B Then
             My.Computer.Audio.Play(My.Resources.raw_Slow2nd5x5, AudioPlayMode.WaitToComplete)
             Call Pause(0.9, "")
             tsStatus.Text = "Load..."
             Call Pause(0.1, "")
             My.Computer.Audio.Play(My.Resources.raw_SecondSlowLoad, AudioPlayMode.WaitToComplete)
 
-        ElseIf CurrentState = 2 Then
+        ElseIf CurrentState = SLOW2 Then
             If mnu5Minx2.Checked Then
                 My.Computer.Audio.Play(My.Resources.raw_Slow3rd5x5, AudioPlayMode.WaitToComplete)
                 Call Pause(0.9, "")
@@ -55,14 +55,14 @@ Partial Public Class Form1
             Else
                 My.Computer.Audio.Play(My.Resources.raw_SecondSlowLoad, AudioPlayMode.WaitToComplete)
             End If
-        ElseIf CurrentState = 3 Then
+        ElseIf CurrentState = SLOW2B Then
             My.Computer.Audio.Play(My.Resources.raw_Slow4th5x5, AudioPlayMode.WaitToComplete)
             Call Pause(0.9, "")
             tsStatus.Text = "Load..."
             Call Pause(0.1, "")
             My.Computer.Audio.Play(My.Resources.raw_Slow4th5x5Load, AudioPlayMode.WaitToComplete)
 
-        ElseIf CurrentState = 4 Then
+        ElseIf CurrentState = SLOW3 Then
             If mnu5Minx2.Checked Then
                 My.Computer.Audio.Play(My.Resources.raw_NMCSlow5x5, AudioPlayMode.WaitToComplete)
                 Call Pause(0.9, "")
@@ -91,35 +91,35 @@ Partial Public Class Form1
                 My.Computer.Audio.Play(My.Resources.raw_Load, AudioPlayMode.WaitToComplete)
             End If
 
-        ElseIf CurrentState = 5 Then
+        ElseIf CurrentState = SLOW3B Then
             My.Computer.Audio.Play(My.Resources.raw_Slow2nd5x5, AudioPlayMode.WaitToComplete)
             Call Pause(0.9, "")
             tsStatus.Text = "Load..."
             Call Pause(0.1, "")
             My.Computer.Audio.Play(My.Resources.raw_SecondSlowLoad, AudioPlayMode.WaitToComplete)
 
-        ElseIf CurrentState = 6 Then
+        ElseIf CurrentState = NMTF1 Then
             My.Computer.Audio.Play(My.Resources.raw_NMCTimedFire, AudioPlayMode.WaitToComplete)
             Call Pause(1, "")
             My.Computer.Audio.Play(My.Resources.raw_TwoStringsTimedFire, AudioPlayMode.WaitToComplete)
             Call Pause(1, "")
             My.Computer.Audio.Play(My.Resources.raw_FirstStringTimedFire, AudioPlayMode.WaitToComplete)
 
-        ElseIf CurrentState = 7 Then
+        ElseIf CurrentState = NMTF2 Then
             My.Computer.Audio.Play(My.Resources.raw_SecondStringTimedFire, AudioPlayMode.WaitToComplete)
         ElseIf CurrentState = NMRF1 Then
             My.Computer.Audio.Play(My.Resources.raw_NMCRapidFire, AudioPlayMode.WaitToComplete)
             Call Pause(1, "")
             My.Computer.Audio.Play(My.Resources.raw_FirstStringRapidFire, AudioPlayMode.WaitToComplete)
 
-        ElseIf CurrentState = 16 Then
+        ElseIf CurrentState = NMRF2 Then
             My.Computer.Audio.Play(My.Resources.raw_SecondStringRapidFire, AudioPlayMode.WaitToComplete)
 
-        ElseIf CurrentState = 8 Then
+        ElseIf CurrentState = TF1 Then
             My.Computer.Audio.Play(My.Resources.raw_TimedFireMatch, AudioPlayMode.WaitToComplete)
             Call Pause(1, "")
             My.Computer.Audio.Play(My.Resources.raw_FirstStringTimedFire, AudioPlayMode.WaitToComplete)
-        ElseIf CurrentState = 9 Then
+        ElseIf CurrentState = TF2 Then
             My.Computer.Audio.Play(My.Resources.raw_SecondStringTimedFire, AudioPlayMode.WaitToComplete)
 
         ElseIf CurrentState = TF3 Then
@@ -157,9 +157,9 @@ Partial Public Class Form1
             Exit Sub
         End If
 
-        ' States above 5 are timed and rapid strings. Slow fire has already given its own load
+        ' States above SLOW3B are timed and rapid strings. Slow fire has already given its own load
         ' command above.
-        If CurrentState > 5 Then
+        If CurrentState > SLOW3B Then
             tsStatus.Text = "With 5 rounds load"
             Call Pause(0.1, "")
             My.Computer.Audio.Play(My.Resources.raw_5roundsLoad, AudioPlayMode.WaitToComplete)
@@ -169,7 +169,7 @@ Partial Public Class Form1
 
         ' Targets are edged before the ready calls for every timed or rapid string, and for slow
         ' fire only when 50-yard turning is on. Face is called under the same test further down.
-        If CurrentState > 5 Or mnu50yardTurn.Checked = True Then
+        If CurrentState > SLOW3B Or mnu50yardTurn.Checked = True Then
             Call Edge(Nothing)
         End If
 
@@ -233,19 +233,19 @@ Partial Public Class Form1
         Call Pause(2.9, "")
         tsStatus.Text = "Fire!"
         Call Pause(0.1, "")
-        If CurrentState > 5 Or mnu50yardTurn.Checked = True Then
+        If CurrentState > SLOW3B Or mnu50yardTurn.Checked = True Then
             Call Face(My.Resources.B37TargetFace)
         End If
-        ' With the horn off, only slow fire on fixed targets (state 5 or below, no 50-yard turn)
+        ' With the horn off, only slow fire on fixed targets (SLOW3B or below, no 50-yard turn)
         ' hears commence fire. Turning-target strings start on the Face call alone.
         If mnuHornOn.Checked = True Then
             My.Computer.Audio.Play(My.Resources._11_horn, AudioPlayMode.WaitToComplete)
-        ElseIf CurrentState <= 5 And mnu50yardTurn.Checked = False Then
+        ElseIf CurrentState <= SLOW3B And mnu50yardTurn.Checked = False Then
             My.Computer.Audio.Play(My.Resources.raw_commencefire, AudioPlayMode.WaitToComplete)
         End If
 
         ' Look to see if done eary.  If not then go until time runs out
-        If CurrentState <= 5 Then
+        If CurrentState <= SLOW3B Then
             btnDoneEarly.Visible = True
             ' Cleared before the clock starts. If it is True when Pause returns, the cease-fire
             ' horn or call below is skipped.
@@ -263,13 +263,13 @@ Partial Public Class Form1
             Pause(10 + AddFaceTime, "Rapid Fire: ")
         End If
         tsStatus.Text = "Cease Fire!"
-        If CurrentState > 5 Or mnu50yardTurn.Checked = True Then
+        If CurrentState > SLOW3B Or mnu50yardTurn.Checked = True Then
             Call Edge(Nothing)
         End If
 
         If mnuHornOn.Checked = True And blnDoneEarly = False Then
             My.Computer.Audio.Play(My.Resources._11_horn, AudioPlayMode.WaitToComplete)
-        ElseIf CurrentState <= 5 And blnDoneEarly = False And mnu50yardTurn.Checked = False Then
+        ElseIf CurrentState <= SLOW3B And blnDoneEarly = False And mnu50yardTurn.Checked = False Then
             My.Computer.Audio.Play(My.Resources.raw_CeaseFire, AudioPlayMode.WaitToComplete)
         End If
         ' Cleared again so the next string starts with no done-early mark.
@@ -294,9 +294,9 @@ Partial Public Class Form1
     Private Sub Alibi(ByVal CurrentState As Integer)
         ' A checked box means an alibi was already accepted for this stage, so its second string
         ' asks for additional alibis. These checkboxes are both read here and set further down.
-        If (CurrentState = 7 And cbNMCTimedAlibi.Checked = True) _
-            Or (CurrentState = 16 And cbNMCRapidAlibi.Checked = True) _
-            Or (CurrentState = 9 And cbTimed1Alibi.Checked = True) _
+        If (CurrentState = NMTF2 And cbNMCTimedAlibi.Checked = True) _
+            Or (CurrentState = NMRF2 And cbNMCRapidAlibi.Checked = True) _
+            Or (CurrentState = TF2 And cbTimed1Alibi.Checked = True) _
             Or (CurrentState = TF4 And cbTimed2Alibi.Checked = True) _
             Or (CurrentState = RF2 And cbRapid1Alibi.Checked = True) _
             Or (CurrentState = RF4 And cbRapid2Alibi.Checked = True) _
@@ -320,8 +320,8 @@ Partial Public Class Form1
 
                 ' These are the first strings of each two-string pair. An accepted alibi is fired
                 ' after the next string, so everyone is told to follow the commands until then.
-                If CurrentState = 6 Or CurrentState = NMRF1 _
-                        Or CurrentState = 8 Or CurrentState = TF3 _
+                If CurrentState = NMTF1 Or CurrentState = NMRF1 _
+                        Or CurrentState = TF1 Or CurrentState = TF3 _
                         Or CurrentState = RF1 Or CurrentState = RF3 Then
 
                     Call Pause(1, "")
@@ -331,13 +331,13 @@ Partial Public Class Form1
                 End If
 
                 ' remember which alibi is approved
-                If CurrentState = 6 Or CurrentState = 7 Then
+                If CurrentState = NMTF1 Or CurrentState = NMTF2 Then
                     cbNMCTimedAlibi.Checked = True
                     pbNMCTA.Image = My.Resources.YellowBall1
-                ElseIf CurrentState = NMRF1 Or CurrentState = 16 Then
+                ElseIf CurrentState = NMRF1 Or CurrentState = NMRF2 Then
                     cbNMCRapidAlibi.Checked = True
                     pbNMCRA.Image = My.Resources.YellowBall1
-                ElseIf CurrentState = 8 Or CurrentState = 9 Then
+                ElseIf CurrentState = TF1 Or CurrentState = TF2 Then
                     cbTimed1Alibi.Checked = True
                     pbTFT1A.Image = My.Resources.YellowBall1
                 ElseIf CurrentState = TF3 Or CurrentState = TF4 Then

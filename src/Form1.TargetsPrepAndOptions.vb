@@ -299,7 +299,7 @@ Partial Public Class Form1
         ' keeps the current label.
         If MyState = DONE Then
             lblRemainingTime.Text = "3:00"
-        ElseIf MyState = 2 Or MyState = 4 Then
+        ElseIf MyState = SLOW2 Or MyState = SLOW3 Then
             lblRemainingTime.Text = "5:00"
         End If
         Initialze()
@@ -315,7 +315,7 @@ Partial Public Class Form1
 
         If MyState = DONE Then
             lblRemainingTime.Text = "3:00"
-        ElseIf MyState = 2 Or MyState = 4 Then
+        ElseIf MyState = SLOW2 Or MyState = SLOW3 Then
             lblRemainingTime.Text = "5:00"
         End If
         Initialze()
@@ -331,7 +331,7 @@ Partial Public Class Form1
 
         If MyState = DONE Then
             lblRemainingTime.Text = "3:00"
-        ElseIf MyState = 2 Or MyState = 4 Then
+        ElseIf MyState = SLOW2 Or MyState = SLOW3 Then
             ' The ten-minute option shows "10:00" for states 2 and 4.
             lblRemainingTime.Text = "10:00"
         End If
@@ -366,9 +366,9 @@ Partial Public Class Form1
 
         ' And binds tighter than Or, so each pair reads "A Or (B And alibi)". The first stage of a
         ' pair always gives False; the second gives False only when its alibi box is checked. For
-        ' example, CS = 7 with cbNMCTimedAlibi unchecked gives True.
-        If CS = 6 Or CS = 7 And cbNMCTimedAlibi.Checked Or CS = NMRF1 Or CS = 16 And cbNMCRapidAlibi.Checked Or
-            CS = 8 Or CS = 9 And cbTimed1Alibi.Checked Or CS = TF3 Or CS = TF4 And cbTimed2Alibi.Checked Or
+        ' example, CS = NMTF2 with cbNMCTimedAlibi unchecked gives True.
+        If CS = NMTF1 Or CS = NMTF2 And cbNMCTimedAlibi.Checked Or CS = NMRF1 Or CS = NMRF2 And cbNMCRapidAlibi.Checked Or
+            CS = TF1 Or CS = TF2 And cbTimed1Alibi.Checked Or CS = TF3 Or CS = TF4 And cbTimed2Alibi.Checked Or
             CS = RF1 Or CS = RF2 And cbRapid1Alibi.Checked Or CS = RF3 Or CS = RF4 And cbRapid2Alibi.Checked Then AreWeDone = False
 
     End Function
