@@ -1,9 +1,6 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-
-    Dim d As Double
-
     ''' <summary>
     ''' Runs one IRFM string: announce, 60 s load, attention, face, fire, edge, stop and unload. The
     ''' manual face and edge buttons stay disabled until the sequence ends.

@@ -6,8 +6,7 @@ Partial Public Class Form1
 
 #Region "Button Click Events"
     Private Sub btnFace_Click(sender As Object, e As EventArgs) Handles btnFace.Click
-        Dim x As Image = My.Resources.B37TargetFace
-        Face(x)
+        Face(My.Resources.B37TargetFace)
         If mnuManual.Checked = True Then
             Dim TotalSeconds As Double
             Dim TimeString As String
@@ -37,8 +36,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub btnEdge_Click(sender As Object, e As EventArgs) Handles btnEdge.Click
-        Dim x As Image = Nothing
-        Edge(x)
+        Edge()
         If mnuManual.Checked = True Then
             ' Writing "0:00" here is what ends the manual face count loop in btnFace_Click.
             lblRemainingTime.Text = "0:00"
@@ -520,8 +518,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Form1_Closed(sender As Object, e As EventArgs) Handles Me.Closed
 
-        Dim x As Image = My.Resources.B37TargetFace
-        Face(x)
+        Face(My.Resources.B37TargetFace)
 
     End Sub
 
@@ -549,8 +546,7 @@ Partial Public Class Form1
 
         tsStatus.Text = "In preparation period"
 
-        Dim x As Image = My.Resources.B37TargetFace
-        Face(x)
+        Face(My.Resources.B37TargetFace)
 
         'play prep coughs first
         If mnuIntRapidFireMatch.Checked Then

@@ -49,7 +49,7 @@ Partial Public Class Form1
         End If
 
         'Set window height
-        Me.Height = Int(My.Computer.Screen.WorkingArea.Size.Height)
+        Me.Height = My.Computer.Screen.WorkingArea.Size.Height
 
         'Set various control sizes and positions
         Dim RemainingTimeFontSize As Single = Int(14.25 * Scale * 4 + 0.25) / 4
@@ -58,10 +58,10 @@ Partial Public Class Form1
         ' sixteenth of a point of the next quarter. At Scale 1.0 the designed 14.25, 15.75 and 72
         ' come back exactly (15.75 * 4 + 0.25 = 63.25, floored to 63, divided by 4). At Scale
         ' 0.789, 15.75 gives 49.95, floored to 49, so the font becomes 12.25.
-        Dim RecordFontSize As Single = Int(15.75 * Scale * 4 + 0.25) / 4
+        Dim BoardFontSize As Single = Int(15.75 * Scale * 4 + 0.25) / 4
         ' At full scale this is 72 points. It is used only for the remaining-time label of a
         ' manual match.
-        Dim SmallFontSize As Single = Int(72.0 * Scale * 4 + 0.25) / 4
+        Dim ManualTimeFontSize As Single = Int(72.0 * Scale * 4 + 0.25) / 4
         ' Each font is built fresh at the scaled size. The designer's font size is never read, so
         ' changing it in the designer has no effect once this runs.
         btnDoneEarly.Font = New Font("Microsoft Sans Serif", RemainingTimeFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
@@ -83,7 +83,7 @@ Partial Public Class Form1
         btnFace.Font = New Font("Microsoft Sans Serif", RemainingTimeFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
         btnFace.Location = New Point(btnFace.Location.X, Int(Scale * 30.0) + ScaleOffset)
         btnFace.Size = New Size(btnFace.Width, Int(Scale * 42.0))
-        btnGo.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+        btnGo.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
         btnGo.Location = New Point(btnGo.Location.X, Int(Scale * 61.0) + ScaleOffset)
         btnGo.Size = New Size(btnGo.Width, Int(Scale * 57.0))
         ' At Scale 1.0 the bottom row (btnGoTo at 873, btnMasterReset and btnPause at 872) ends at
@@ -93,7 +93,7 @@ Partial Public Class Form1
         btnMasterReset.Font = New Font("Microsoft Sans Serif", RemainingTimeFontSize, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         btnMasterReset.Location = New Point(btnMasterReset.Location.X, Int(Scale * 872.0) + ScaleOffset)
         btnMasterReset.Size = New Size(btnMasterReset.Width, Int(Scale * 40.0))
-        btnPause.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+        btnPause.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
         btnPause.Location = New Point(btnPause.Location.X, Int(Scale * 872.0) + ScaleOffset)
         btnPause.Size = New Size(btnPause.Width, Int(Scale * 40.0))
         pbDone.Location = New Point(pbDone.Location.X, Int(Scale * 116.0) + ScaleOffset)
@@ -104,7 +104,7 @@ Partial Public Class Form1
         ' 72-point font. All other matches use a 42-pixel strip at Y 61 in the same 14.25-point
         ' font as the timer buttons.
         If mnuManual.Checked Then 'manual match
-            lblRemainingTime.Font = New Font("Microsoft Sans Serif", SmallFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            lblRemainingTime.Font = New Font("Microsoft Sans Serif", ManualTimeFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             pnlTime.Location = New Point(pnlTime.Location.X, Int(Scale * 200.0) + ScaleOffset)
             pnlTime.Size = New Size(pnlTime.Width, Int(Scale * 123.0))
         Else '2700 or other matches
@@ -117,46 +117,46 @@ Partial Public Class Form1
         ' the three international items is checked, so any match type without its own branch gets
         ' the NMC layout. Zombie shares the International Centerfire group box and indicators.
         If mnuIntCFPistolMatch.Checked Or mnuZombie.Checked Then 'International Centerfire Pistol Match or Zombie
-            gbIntCFMatch.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            gbIntCFMatch.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             gbIntCFMatch.Location = New Point(gbIntCFMatch.Location.X, Int(Scale * 250.0) + ScaleOffset)
             gbIntCFMatch.Size = New Size(gbIntCFMatch.Width, Int(Scale * 317.0))
 
-            lblSighters.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            lblSighters.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             ' No ScaleOffset is added here or to the other labels and indicators in this branch.
             ' Only the group box receives the centering shift, so these Y values are the design
             ' offsets multiplied by Scale.
             lblSighters.Location = New Point(lblSighters.Location.X, Int(Scale * 138.0))
             lblSighters.Size = New Size(lblSighters.Width, Int(Scale * 25.0))
-            lblIPCForRecord.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            lblIPCForRecord.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             lblIPCForRecord.Location = New Point(lblIPCForRecord.Location.X, Int(Scale * 237.0))
             lblIPCForRecord.Size = New Size(lblIPCForRecord.Width, Int(Scale * 25.0))
 
-            lblIPCS1.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            lblIPCS1.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             lblIPCS1.Location = New Point(lblIPCS1.Location.X, Int(Scale * 188.0))
             lblIPCS1.Size = New Size(lblIPCS1.Width, Int(Scale * 25.0))
-            lblIPCS2.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            lblIPCS2.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             lblIPCS2.Location = New Point(lblIPCS2.Location.X, Int(Scale * 188.0))
             lblIPCS2.Size = New Size(lblIPCS2.Width, Int(Scale * 25.0))
-            lblIPCS3.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            lblIPCS3.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             lblIPCS3.Location = New Point(lblIPCS3.Location.X, Int(Scale * 188.0))
             lblIPCS3.Size = New Size(lblIPCS3.Width, Int(Scale * 25.0))
-            lblIPCS4.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            lblIPCS4.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             lblIPCS4.Location = New Point(lblIPCS4.Location.X, Int(Scale * 188.0))
             lblIPCS4.Size = New Size(lblIPCS4.Width, Int(Scale * 25.0))
-            lblIPCS5.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            lblIPCS5.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             lblIPCS5.Location = New Point(lblIPCS5.Location.X, Int(Scale * 188.0))
             lblIPCS5.Size = New Size(lblIPCS5.Width, Int(Scale * 25.0))
-            lblIPCS6.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            lblIPCS6.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             lblIPCS6.Location = New Point(lblIPCS6.Location.X, Int(Scale * 188.0))
             lblIPCS6.Size = New Size(lblIPCS6.Width, Int(Scale * 25.0))
 
-            rbICFPrecision.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            rbICFPrecision.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             rbICFPrecision.Location = New Point(rbICFPrecision.Location.X, Int(Scale * 44.0))
             rbICFPrecision.Size = New Size(rbICFPrecision.Width, Int(Scale * 25.0))
-            rbICFRapidFire.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            rbICFRapidFire.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             rbICFRapidFire.Location = New Point(rbICFRapidFire.Location.X, Int(Scale * 80.0))
             rbICFRapidFire.Size = New Size(rbICFRapidFire.Width, Int(Scale * 25.0))
-            cbDuelloAlibi.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            cbDuelloAlibi.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             cbDuelloAlibi.Location = New Point(cbDuelloAlibi.Location.X, Int(Scale * 137.0))
             cbDuelloAlibi.Size = New Size(cbDuelloAlibi.Width, Int(Scale * 29.0))
 
@@ -186,43 +186,43 @@ Partial Public Class Form1
         ElseIf mnuIntStdPistolMatch.Checked Then  'International Standard Pistol Match
             ' All three international group boxes share Y 250 and height 317, so they fill the
             ' same area of the form.
-            gbIntlStdPistol.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            gbIntlStdPistol.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             gbIntlStdPistol.Location = New Point(gbIntlStdPistol.Location.X, Int(Scale * 250.0) + ScaleOffset)
             gbIntlStdPistol.Size = New Size(gbIntlStdPistol.Width, Int(Scale * 317.0))
-            cbISP_RA.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            cbISP_RA.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             cbISP_RA.Location = New Point(cbISP_RA.Location.X, Int(Scale * 243.0))
             cbISP_RA.Size = New Size(cbISP_RA.Width, Int(Scale * 29.0))
-            cbISP_TA.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            cbISP_TA.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             cbISP_TA.Location = New Point(cbISP_TA.Location.X, Int(Scale * 169.0))
             cbISP_TA.Size = New Size(cbISP_TA.Width, Int(Scale * 29.0))
-            cbISP_SA.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            cbISP_SA.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             cbISP_SA.Location = New Point(cbISP_SA.Location.X, Int(Scale * 88.0))
             cbISP_SA.Size = New Size(cbISP_SA.Width, Int(Scale * 29.0))
-            lblISP_Alibi.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            lblISP_Alibi.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             lblISP_Alibi.Location = New Point(lblISP_Alibi.Location.X, Int(Scale * 45.0))
             lblISP_Alibi.Size = New Size(lblISP_Alibi.Width, Int(Scale * 25.0))
-            lblISP_Sighter.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            lblISP_Sighter.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             lblISP_Sighter.Location = New Point(lblISP_Sighter.Location.X, Int(Scale * 45.0))
             lblISP_Sighter.Size = New Size(lblISP_Sighter.Width, Int(Scale * 25.0))
-            lblISP_S4.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            lblISP_S4.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             lblISP_S4.Location = New Point(lblISP_S4.Location.X, Int(Scale * 45.0))
             lblISP_S4.Size = New Size(lblISP_S4.Width, Int(Scale * 25.0))
-            lblISP_S3.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            lblISP_S3.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             lblISP_S3.Location = New Point(lblISP_S3.Location.X, Int(Scale * 45.0))
             lblISP_S3.Size = New Size(lblISP_S3.Width, Int(Scale * 25.0))
-            lblISP_S2.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            lblISP_S2.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             lblISP_S2.Location = New Point(lblISP_S2.Location.X, Int(Scale * 45.0))
             lblISP_S2.Size = New Size(lblISP_S2.Width, Int(Scale * 25.0))
-            lblISP_S1.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            lblISP_S1.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             lblISP_S1.Location = New Point(lblISP_S1.Location.X, Int(Scale * 45.0))
             lblISP_S1.Size = New Size(lblISP_S1.Width, Int(Scale * 25.0))
-            lblISPRapid.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            lblISPRapid.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             lblISPRapid.Location = New Point(lblISPRapid.Location.X, Int(Scale * 249.0))
             lblISPRapid.Size = New Size(lblISPRapid.Width, Int(Scale * 25.0))
-            lblISPTimed.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            lblISPTimed.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             lblISPTimed.Location = New Point(lblISPTimed.Location.X, Int(Scale * 170.0))
             lblISPTimed.Size = New Size(lblISPTimed.Width, Int(Scale * 25.0))
-            lblISPSlow.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            lblISPSlow.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             lblISPSlow.Location = New Point(lblISPSlow.Location.X, Int(Scale * 91.0))
             lblISPSlow.Size = New Size(lblISPSlow.Width, Int(Scale * 25.0))
 
@@ -260,16 +260,16 @@ Partial Public Class Form1
             pbISP_S1.Size = New Size(pbISP_S1.Width, Int(VScale * 57.0))
 
         ElseIf mnuIntRapidFireMatch.Checked Then 'International Rapid Fire Match
-            gbIntRapidFire.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            gbIntRapidFire.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             gbIntRapidFire.Location = New Point(gbIntRapidFire.Location.X, Int(Scale * 250.0) + ScaleOffset)
             gbIntRapidFire.Size = New Size(gbIntRapidFire.Width, Int(Scale * 317.0))
-            cbIRFM_4sAlibi.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            cbIRFM_4sAlibi.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             cbIRFM_4sAlibi.Location = New Point(cbIRFM_4sAlibi.Location.X, Int(Scale * 248.0))
             cbIRFM_4sAlibi.Size = New Size(cbIRFM_4sAlibi.Width, Int(Scale * 29.0))
-            cbIRFM_6sAlibi.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            cbIRFM_6sAlibi.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             cbIRFM_6sAlibi.Location = New Point(cbIRFM_6sAlibi.Location.X, Int(Scale * 187.0))
             cbIRFM_6sAlibi.Size = New Size(cbIRFM_6sAlibi.Width, Int(Scale * 29.0))
-            cbIRFM_8sAlibi.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            cbIRFM_8sAlibi.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             cbIRFM_8sAlibi.Location = New Point(cbIRFM_8sAlibi.Location.X, Int(Scale * 117.0))
             cbIRFM_8sAlibi.Size = New Size(cbIRFM_8sAlibi.Width, Int(Scale * 29.0))
 
@@ -293,36 +293,36 @@ Partial Public Class Form1
             pbIRFM_8S1.Size = New Size(pbIRFM_8S1.Width, Int(VScale * 57.0))
             pbIRFM_8SS.Location = New Point(pbIRFM_8SS.Location.X, Int(Scale * 30.0))
             pbIRFM_8SS.Size = New Size(pbIRFM_8SS.Width, Int(VScale * 57.0))
-            lblIRFM_Sighters.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            lblIRFM_Sighters.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             lblIRFM_Sighters.Location = New Point(lblIRFM_Sighters.Location.X, Int(Scale * 48.0))
             lblIRFM_Sighters.Size = New Size(lblIRFM_Sighters.Width, Int(Scale * 25.0))
-            lblIRFM_4seconds.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            lblIRFM_4seconds.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             lblIRFM_4seconds.Location = New Point(lblIRFM_4seconds.Location.X, Int(Scale * 258.0))
             lblIRFM_4seconds.Size = New Size(lblIRFM_4seconds.Width, Int(Scale * 25.0))
-            lblIRFM_6seconds.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            lblIRFM_6seconds.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             lblIRFM_6seconds.Location = New Point(lblIRFM_6seconds.Location.X, Int(Scale * 188.0))
             lblIRFM_6seconds.Size = New Size(lblIRFM_6seconds.Width, Int(Scale * 25.0))
-            lblIRFM_8seconds.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            lblIRFM_8seconds.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             lblIRFM_8seconds.Location = New Point(lblIRFM_8seconds.Location.X, Int(Scale * 118.0))
             lblIRFM_8seconds.Size = New Size(lblIRFM_8seconds.Width, Int(Scale * 25.0))
 
         Else 'NMC match
-            cbNMCRapidAlibi.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            cbNMCRapidAlibi.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             cbNMCRapidAlibi.Location = New Point(cbNMCRapidAlibi.Location.X, Int(Scale * 223.0))
             cbNMCRapidAlibi.Size = New Size(cbNMCRapidAlibi.Width, Int(Scale * 29.0))
-            cbNMCTimedAlibi.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            cbNMCTimedAlibi.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             cbNMCTimedAlibi.Location = New Point(cbNMCTimedAlibi.Location.X, Int(Scale * 143.0))
             cbNMCTimedAlibi.Size = New Size(cbNMCTimedAlibi.Width, Int(Scale * 29.0))
-            cbRapid1Alibi.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            cbRapid1Alibi.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             cbRapid1Alibi.Location = New Point(cbRapid1Alibi.Location.X, Int(Scale * 40.0))
             cbRapid1Alibi.Size = New Size(cbRapid1Alibi.Width, Int(Scale * 29.0))
-            cbRapid2Alibi.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            cbRapid2Alibi.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             cbRapid2Alibi.Location = New Point(cbRapid2Alibi.Location.X, Int(Scale * 120.0))
             cbRapid2Alibi.Size = New Size(cbRapid2Alibi.Width, Int(Scale * 29.0))
-            cbTimed1Alibi.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            cbTimed1Alibi.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             cbTimed1Alibi.Location = New Point(cbTimed1Alibi.Location.X, Int(Scale * 40.0))
             cbTimed1Alibi.Size = New Size(cbTimed1Alibi.Width, Int(Scale * 29.0))
-            cbTimed2Alibi.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            cbTimed2Alibi.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             cbTimed2Alibi.Location = New Point(cbTimed2Alibi.Location.X, Int(Scale * 120.0))
             cbTimed2Alibi.Size = New Size(cbTimed2Alibi.Width, Int(Scale * 29.0))
 
@@ -330,56 +330,56 @@ Partial Public Class Form1
             ' to 462, gbTimedFire from 468 to 656, and gbRapidFire from 662 to 851, which stays
             ' above the bottom button row at 872. Moving or resizing one of them means adjusting
             ' the others to keep that spacing.
-            gbNMC.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            gbNMC.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             gbNMC.Location = New Point(gbNMC.Location.X, Int(Scale * 189.0) + ScaleOffset)
             gbNMC.Size = New Size(gbNMC.Width, Int(Scale * 273.0))
-            gbRapidFire.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            gbRapidFire.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             gbRapidFire.Location = New Point(gbRapidFire.Location.X, Int(Scale * 662.0) + ScaleOffset)
             gbRapidFire.Size = New Size(gbRapidFire.Width, Int(Scale * 189.0))
-            gbTimedFire.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            gbTimedFire.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             gbTimedFire.Location = New Point(gbTimedFire.Location.X, Int(Scale * 468.0) + ScaleOffset)
             gbTimedFire.Size = New Size(gbTimedFire.Width, Int(Scale * 188.0))
 
-            lblNMCAlibi.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            lblNMCAlibi.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             lblNMCAlibi.Location = New Point(lblNMCAlibi.Location.X, Int(Scale * 100.0))
             lblNMCAlibi.Size = New Size(lblNMCAlibi.Width, Int(Scale * 25.0))
-            lblNMCRapidFire.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            lblNMCRapidFire.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             lblNMCRapidFire.Location = New Point(lblNMCRapidFire.Location.X, Int(Scale * 224.0))
             lblNMCRapidFire.Size = New Size(lblNMCRapidFire.Width, Int(Scale * 25.0))
-            lblNMCSlowFire.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            lblNMCSlowFire.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             lblNMCSlowFire.Location = New Point(lblNMCSlowFire.Location.X, Int(Scale * 48.0))
             lblNMCSlowFire.Size = New Size(lblNMCSlowFire.Width, Int(Scale * 25.0))
-            lblP100Slow2.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            lblP100Slow2.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             lblP100Slow2.Location = New Point(lblP100Slow2.Location.X, Int(Scale * 48.0))
             lblP100Slow2.Size = New Size(lblP100Slow2.Width, Int(Scale * 25.0))
-            lblNMCString1.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            lblNMCString1.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             lblNMCString1.Location = New Point(lblNMCString1.Location.X, Int(Scale * 100.0))
             lblNMCString1.Size = New Size(lblNMCString1.Width, Int(Scale * 25.0))
-            lblNMCString2.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            lblNMCString2.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             lblNMCString2.Location = New Point(lblNMCString2.Location.X, Int(Scale * 100.0))
             lblNMCString2.Size = New Size(lblNMCString2.Width, Int(Scale * 25.0))
-            lblNMCTimedFire.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            lblNMCTimedFire.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             lblNMCTimedFire.Location = New Point(lblNMCTimedFire.Location.X, Int(Scale * 144.0))
             lblNMCTimedFire.Size = New Size(lblNMCTimedFire.Width, Int(Scale * 25.0))
-            lblRFT1.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            lblRFT1.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             lblRFT1.Location = New Point(lblRFT1.Location.X, Int(Scale * 41.0))
             lblRFT1.Size = New Size(lblRFT1.Width, Int(Scale * 25.0))
-            lblRFT2.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            lblRFT2.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             lblRFT2.Location = New Point(lblRFT2.Location.X, Int(Scale * 121.0))
             lblRFT2.Size = New Size(lblRFT2.Width, Int(Scale * 25.0))
-            lblSlow1.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            lblSlow1.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             ' These two labels and the four pbSF images add ScaleOffset. On a working area taller
             ' than 973 pixels they therefore move down by the centering shift, while the other NMC
             ' labels and indicators keep their scaled design Y.
             lblSlow1.Location = New Point(lblSlow1.Location.X, Int(Scale * 38.0) + ScaleOffset)
             lblSlow1.Size = New Size(lblSlow1.Width, Int(Scale * 25.0))
-            lblSlowFire2.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            lblSlowFire2.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             lblSlowFire2.Location = New Point(lblSlowFire2.Location.X, Int(Scale * 116.0) + ScaleOffset)
             lblSlowFire2.Size = New Size(lblSlowFire2.Width, Int(Scale * 25.0))
-            lblTFT1.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            lblTFT1.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             lblTFT1.Location = New Point(lblTFT1.Location.X, Int(Scale * 41.0))
             lblTFT1.Size = New Size(lblTFT1.Width, Int(Scale * 25.0))
-            lblTFT2.Font = New Font("Microsoft Sans Serif", RecordFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            lblTFT2.Font = New Font("Microsoft Sans Serif", BoardFontSize, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             lblTFT2.Location = New Point(lblTFT2.Location.X, Int(Scale * 121.0))
             lblTFT2.Size = New Size(lblTFT2.Width, Int(Scale * 25.0))
 
