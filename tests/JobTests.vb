@@ -1,4 +1,4 @@
-''' <summary>One test for each job of the console (shared/JOBS.md), run as a user runs it.</summary>
+''' <summary>One test for each thing the console does, run as a user runs it.</summary>
 Public Class JobTests
 
     <Fact>

@@ -1,4 +1,4 @@
-''' <summary>The rules the jobs rest on, related cases grouped.</summary>
+''' <summary>The rules the console's runs rest on, related cases grouped.</summary>
 Public Class RuleTests
 
     <Fact>
