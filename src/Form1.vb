@@ -109,7 +109,7 @@ Partial Public Class Form1
     Private blnInPrep As Boolean                'Shooters are doing prep
     Private blnExitPrep As Boolean              'Supervisor wants to exit prep
     Private blnStopTimer As Boolean             'Stop receiving the timer messages
-    Private strNMC As String                    '900 Alternating or 50 yard turn NMC
+    Private strNMC As String = "NMC"            '900 Alternating or 50 yard turn NMC
     ''' <summary>
     ''' False until a port is picked in the Setup menu. Anything that opens or writes to SerialPort1
     ''' depends on that choice having been made.

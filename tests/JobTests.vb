@@ -190,6 +190,10 @@ Public Class JobTests
             Assert.Equal({"grey", "grey", "grey", "grey", "grey", "green", "yellow"},
                          {F.pbSF1, F.pbNMCR2, F.pbTFS1, F.pbTFS2, F.pbTFT1A, F.pbTFS3, F.pbTFS4}.Select(AddressOf Range.Colour))
             Assert.Equal(("0:20", True, False, "Go To..."), (F.lblRemainingTime.Text, F.btnGo.Enabled, F.btnPrep.Visible, F.btnGoTo.Text))
+            Range.Click(F.pbNMCT2)
+            Assert.Equal("Go To NMC TF String 2", F.btnGoTo.Text)
+            F.btnGoTo.PerformClick()
+            Assert.Equal(("grey", "green", "0:20"), (Range.Colour(F.pbNMCT1), Range.Colour(F.pbNMCT2), F.lblRemainingTime.Text))
         End Using
     End Sub
 
